@@ -43,6 +43,7 @@ Partial Friend Class Form1
 		Me.btnRed.Size = New System.Drawing.Size(161, 33)
 		Me.btnRed.TabIndex = 0
 		Me.btnRed.Text = "Червен!"
+		Me.Label1.AutoSize = True
 		Me.Label1.BackColor = System.Drawing.Color.Transparent
 		Me.Label1.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
