@@ -6,7 +6,7 @@ Imports System.Runtime.ExceptionServices
 
 ' Drives a program as a person would: starts its Main and answers the modal boxes it shows.
 Friend Module Ui
-    ' Runs the Main of program's assembly; once its window is up, hands the window to act, then closes it.
+    ' Runs the Main of the program that holds T; once its window is up, hands the window to act, then closes it.
     Public Sub RunMain(Of T As Form)(ByVal act As Action(Of T))
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim timer As New Timer With {.Interval = 50}
