@@ -22,11 +22,12 @@ Public Class Project3Tests
     End Sub
 
     <Fact>
-    Public Sub TextThatIsNoNumberShowsTheErrorBox()
+    Public Sub TextThatIsNoNumberShowsTheErrorBoxAndNoResult()
         RunMain(Of frmMain)(
             Sub(form)
+                Calculate(form, "7")
                 Assert.Equal({"ГРЕШКА:: Невалидни входни данни"}, Calculate(form, "abc"))
-                Assert.EndsWith("за x = 0" & vbNewLine & "е 0", form.lblFx.Text)
+                Assert.EndsWith("за x = 7" & vbNewLine & "е 19", form.lblFx.Text)
             End Sub)
     End Sub
 End Class

@@ -29,6 +29,6 @@ Friend Class frmMain
 		Exit Sub
 DataInvalid: 
 		MsgBox("Невалидни входни данни", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly + MsgBoxStyle.DefaultButton1, "ГРЕШКА:")
-		Resume Next
+		Exit Sub
 	End Sub
 End Class

@@ -19,7 +19,7 @@ Partial Friend Class frmMain
 
 ErrHandler:
         'В случай на некоректни входни данни
-        If Err.Number = 13 And ВХОДНИ_ДАННИ <> "" Then MsgBox("Некоректни входни данни!", MsgBoxStyle.Critical, "ГРЕШКА!")
+        If (Err.Number = 13 Or Err.Number = 6) And ВХОДНИ_ДАННИ <> "" Then MsgBox("Некоректни входни данни!", MsgBoxStyle.Critical, "ГРЕШКА!")
     End Sub
 
     Private Sub btnIztrivane_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnIztrivane.Click
