@@ -23,7 +23,6 @@ Partial Friend Class frmMain
     'Той може да бъде променен с помощта на Windows Form Designer.  
     'Не го променяйте с помощта редактора на кода.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmMain))
         Me.components = New System.ComponentModel.Container()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
         Me.btnIztrivane = New System.Windows.Forms.Button
